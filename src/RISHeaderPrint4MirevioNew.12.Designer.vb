@@ -1,0 +1,4 @@
+Partial Class RISHeaderPrint4MirevioNew
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class

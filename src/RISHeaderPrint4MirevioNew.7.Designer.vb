@@ -1,0 +1,393 @@
+Partial Public Class RISHeaderPrint4MirevioNew
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+#Region "Component Designer generated code"
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponentPart5()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(RISHeaderPrint4MirevioNew))
+        Me.cellTransportName.StylePriority.UseBorders = False
+        Me.cellTransportName.StylePriority.UseTextAlignment = False
+        Me.cellTransportName.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.cellTP.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.cellTP.Location = New System.Drawing.Point(575, 0)
+        Me.cellTP.Name = "cellTP"
+        Me.cellTP.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.cellTP.Size = New System.Drawing.Size(191, 20)
+        Me.cellTP.StylePriority.UseBorders = False
+        Me.cellTP.StylePriority.UseTextAlignment = False
+        Me.cellTP.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.XrPictureBox2.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrPictureBox2.Image = CType(resources.GetObject("XrPictureBox2.Image"), System.Drawing.Image)
+        Me.XrPictureBox2.Location = New System.Drawing.Point(93, 0)
+        Me.XrPictureBox2.Name = "XrPictureBox2"
+        Me.XrPictureBox2.Size = New System.Drawing.Size(70, 70)
+        Me.XrPictureBox2.Sizing = DevExpress.XtraPrinting.ImageSizeMode.ZoomImage
+        Me.XrPictureBox2.StylePriority.UseBorders = False
+        Me.XrTableCell8.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox2})
+        Me.XrTableCell8.Location = New System.Drawing.Point(507, 0)
+        Me.XrTableCell8.Name = "XrTableCell8"
+        Me.XrTableCell8.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell8.Size = New System.Drawing.Size(259, 73)
+        Me.CellNotifyNumber.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.CellNotifyNumber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CellNotifyNumber.Location = New System.Drawing.Point(12, 29)
+        Me.CellNotifyNumber.Multiline = True
+        Me.CellNotifyNumber.Name = "CellNotifyNumber"
+        Me.CellNotifyNumber.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.CellNotifyNumber.Size = New System.Drawing.Size(218, 25)
+        Me.CellNotifyNumber.StylePriority.UseBorders = False
+        Me.CellNotifyNumber.StylePriority.UseFont = False
+        Me.CellNotifyNumber.StylePriority.UseTextAlignment = False
+        Me.CellNotifyNumber.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrLabel10.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrLabel10.Location = New System.Drawing.Point(54, 4)
+        Me.XrLabel10.Name = "XrLabel10"
+        Me.XrLabel10.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel10.Size = New System.Drawing.Size(126, 23)
+        Me.XrLabel10.StylePriority.UseBorders = False
+        Me.XrLabel10.StylePriority.UseTextAlignment = False
+        Me.XrLabel10.Text = "Notification Number"
+        Me.XrLabel10.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell4.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.CellNotifyNumber, Me.XrLabel10})
+        Me.XrTableCell4.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell4.Location = New System.Drawing.Point(253, 0)
+        Me.XrTableCell4.Multiline = True
+        Me.XrTableCell4.Name = "XrTableCell4"
+        Me.XrTableCell4.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell4.Size = New System.Drawing.Size(254, 73)
+        Me.XrTableCell4.StylePriority.UseFont = False
+        Me.XrTableCell4.StylePriority.UseTextAlignment = False
+        Me.XrTableCell4.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.CellBales.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.CellBales.Location = New System.Drawing.Point(126, 0)
+        Me.CellBales.Name = "CellBales"
+        Me.CellBales.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.CellBales.Size = New System.Drawing.Size(127, 73)
+        Me.CellBales.StylePriority.UseBorders = False
+        Me.CellBales.StylePriority.UseTextAlignment = False
+        Me.CellBales.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopLeft
+        Me.XrTableCell14.Borders = CType((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell14.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell14.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell14.Multiline = True
+        Me.XrTableCell14.Name = "XrTableCell14"
+        Me.XrTableCell14.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell14.Size = New System.Drawing.Size(126, 73)
+        Me.XrTableCell14.StylePriority.UseBorders = False
+        Me.XrTableCell14.StylePriority.UseFont = False
+        Me.XrTableCell14.Text = "No.Of Bales" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "PCS" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "G.Weight" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "N.Weight"
+        Me.XrTableRow8.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell14, Me.CellBales, Me.XrTableCell4, Me.XrTableCell8})
+        Me.XrTableRow8.Name = "XrTableRow8"
+        Me.XrTableRow8.Size = New System.Drawing.Size(766, 73)
+        Me.XrTable2.BorderColor = System.Drawing.SystemColors.AppWorkspace
+        Me.XrTable2.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTable2.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTable2.Location = New System.Drawing.Point(0, 316)
+        Me.XrTable2.Name = "XrTable2"
+        Me.XrTable2.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow8})
+        Me.XrTable2.Size = New System.Drawing.Size(766, 73)
+        Me.XrTable2.StylePriority.UseBorderColor = False
+        Me.XrTable2.StylePriority.UseBorders = False
+        Me.XrTable2.StylePriority.UseFont = False
+        Me.CellDateAndBaleNo.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.CellDateAndBaleNo.Location = New System.Drawing.Point(0, 0)
+        Me.CellDateAndBaleNo.Name = "CellDateAndBaleNo"
+        Me.CellDateAndBaleNo.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.CellDateAndBaleNo.Size = New System.Drawing.Size(390, 23)
+        Me.CellDateAndBaleNo.StylePriority.UseBorders = False
+        Me.CellDateAndBaleNo.StylePriority.UseTextAlignment = False
+        Me.CellDateAndBaleNo.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.XrTableRow12.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.CellDateAndBaleNo, Me.CellLrno, Me.CellLRDate})
+        Me.XrTableRow12.Name = "XrTableRow12"
+        Me.XrTableRow12.Size = New System.Drawing.Size(766, 23)
+        Me.CellLrno.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.CellLrno.Location = New System.Drawing.Point(390, 0)
+        Me.CellLrno.Name = "CellLrno"
+        Me.CellLrno.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.CellLrno.Size = New System.Drawing.Size(188, 23)
+        Me.CellLrno.StylePriority.UseBorders = False
+        Me.CellLrno.StylePriority.UseTextAlignment = False
+        Me.CellLrno.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.CellLRDate.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.CellLRDate.Location = New System.Drawing.Point(578, 0)
+        Me.CellLRDate.Name = "CellLRDate"
+        Me.CellLRDate.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.CellLRDate.Size = New System.Drawing.Size(188, 23)
+        Me.CellLRDate.StylePriority.UseBorders = False
+        Me.CellLRDate.StylePriority.UseTextAlignment = False
+        Me.CellLRDate.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell16.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell16.Name = "XrTableCell16"
+        Me.XrTableCell16.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell16.Size = New System.Drawing.Size(390, 23)
+        Me.XrTableCell16.StylePriority.UseTextAlignment = False
+        Me.XrTableCell16.Text = "Dly.No. & Date / Bale Nos. :"
+        Me.XrTableCell16.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.XrTableRow11.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell16, Me.XrTableCell11, Me.XrTableCell35})
+        Me.XrTableRow11.Name = "XrTableRow11"
+        Me.XrTableRow11.Size = New System.Drawing.Size(766, 23)
+        Me.XrTableCell11.Location = New System.Drawing.Point(390, 0)
+        Me.XrTableCell11.Name = "XrTableCell11"
+        Me.XrTableCell11.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell11.Size = New System.Drawing.Size(188, 23)
+        Me.XrTableCell11.StylePriority.UseTextAlignment = False
+        Me.XrTableCell11.Text = "LR No."
+        Me.XrTableCell11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell35.Location = New System.Drawing.Point(578, 0)
+        Me.XrTableCell35.Name = "XrTableCell35"
+        Me.XrTableCell35.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell35.Size = New System.Drawing.Size(188, 23)
+        Me.XrTableCell35.StylePriority.UseTextAlignment = False
+        Me.XrTableCell35.Text = "LR Date"
+        Me.XrTableCell35.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTable4.BorderColor = System.Drawing.SystemColors.AppWorkspace
+        Me.XrTable4.Borders = CType((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTable4.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTable4.Location = New System.Drawing.Point(0, 389)
+        Me.XrTable4.Name = "XrTable4"
+        Me.XrTable4.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow11, Me.XrTableRow12})
+        Me.XrTable4.Size = New System.Drawing.Size(766, 46)
+        Me.XrTable4.StylePriority.UseBorderColor = False
+        Me.XrTable4.StylePriority.UseBorders = False
+        Me.XrTable4.StylePriority.UseFont = False
+        Me.XrTableCell22.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell22.Location = New System.Drawing.Point(626, 0)
+        Me.XrTableCell22.Name = "XrTableCell22"
+        Me.XrTableCell22.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell22.Size = New System.Drawing.Size(140, 55)
+        Me.XrTableCell22.StylePriority.UseBorders = False
+        Me.XrTableCell21.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell21.Location = New System.Drawing.Point(460, 0)
+        Me.XrTableCell21.Name = "XrTableCell21"
+        Me.XrTableCell21.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell21.Size = New System.Drawing.Size(166, 55)
+        Me.XrTableCell21.StylePriority.UseBorders = False
+        Me.XrTableCell20.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell20.Location = New System.Drawing.Point(390, 0)
+        Me.XrTableCell20.Name = "XrTableCell20"
+        Me.XrTableCell20.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell20.Size = New System.Drawing.Size(70, 55)
+        Me.XrTableCell20.StylePriority.UseBorders = False
+        Me.XrLabel8.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrLabel8.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrLabel8.Location = New System.Drawing.Point(75, 0)
+        Me.XrLabel8.Name = "XrLabel8"
+        Me.XrLabel8.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel8.Size = New System.Drawing.Size(225, 23)
+        Me.XrLabel8.StylePriority.UseBorders = False
+        Me.XrLabel8.StylePriority.UseFont = False
+        Me.XrLabel8.StylePriority.UseTextAlignment = False
+        Me.XrLabel8.Text = "ANNEXURE ENCLOSED"
+        Me.XrLabel8.TextAlignment = DevExpress.XtraPrinting.TextAlignment.BottomCenter
+        Me.CelltotalPcs.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.CelltotalPcs.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CelltotalPcs.Location = New System.Drawing.Point(75, 24)
+        Me.CelltotalPcs.Name = "CelltotalPcs"
+        Me.CelltotalPcs.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.CelltotalPcs.Size = New System.Drawing.Size(225, 23)
+        Me.CelltotalPcs.StylePriority.UseBorders = False
+        Me.CelltotalPcs.StylePriority.UseFont = False
+        Me.CelltotalPcs.StylePriority.UseTextAlignment = False
+        Me.CelltotalPcs.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopCenter
+        Me.XrTableCell19.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel8, Me.CelltotalPcs})
+        Me.XrTableCell19.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell19.Name = "XrTableCell19"
+        Me.XrTableCell19.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell19.Size = New System.Drawing.Size(390, 55)
+        Me.XrTableCell19.StylePriority.UseTextAlignment = False
+        Me.XrTableCell19.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableRow14.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableRow14.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell19, Me.XrTableCell20, Me.XrTableCell21, Me.XrTableCell22})
+        Me.XrTableRow14.Name = "XrTableRow14"
+        Me.XrTableRow14.Size = New System.Drawing.Size(766, 55)
+        Me.XrTableRow14.StylePriority.UseBorders = False
+        Me.XrTableCell18.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell18.Location = New System.Drawing.Point(626, 0)
+        Me.XrTableCell18.Name = "XrTableCell18"
+        Me.XrTableCell18.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell18.Size = New System.Drawing.Size(140, 17)
+        Me.XrTableCell18.StylePriority.UseBorders = False
+        Me.XrTableCell18.StylePriority.UseTextAlignment = False
+        Me.XrTableCell18.Text = "Amount"
+        Me.XrTableCell18.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell17.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell17.Location = New System.Drawing.Point(460, 0)
+        Me.XrTableCell17.Name = "XrTableCell17"
+        Me.XrTableCell17.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell17.Size = New System.Drawing.Size(166, 17)
+        Me.XrTableCell17.StylePriority.UseBorders = False
+        Me.XrTableCell17.StylePriority.UseTextAlignment = False
+        Me.XrTableCell17.Text = "Rate"
+        Me.XrTableCell17.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell15.Borders = CType((DevExpress.XtraPrinting.BorderSide.Right Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell15.Location = New System.Drawing.Point(390, 0)
+        Me.XrTableCell15.Name = "XrTableCell15"
+        Me.XrTableCell15.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell15.Size = New System.Drawing.Size(70, 17)
+        Me.XrTableCell15.StylePriority.UseBorders = False
+        Me.XrTableCell15.StylePriority.UseTextAlignment = False
+        Me.XrTableCell15.Text = "Qty"
+        Me.XrTableCell15.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableCell2.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell2.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell2.Name = "XrTableCell2"
+        Me.XrTableCell2.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell2.Size = New System.Drawing.Size(390, 17)
+        Me.XrTableCell2.StylePriority.UseBorders = False
+        Me.XrTableCell2.StylePriority.UseTextAlignment = False
+        Me.XrTableCell2.Text = "Description Of Goods"
+        Me.XrTableCell2.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.XrTableRow13.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell2, Me.XrTableCell15, Me.XrTableCell17, Me.XrTableCell18})
+        Me.XrTableRow13.Name = "XrTableRow13"
+        Me.XrTableRow13.Size = New System.Drawing.Size(766, 17)
+        Me.XrTable5.BorderColor = System.Drawing.SystemColors.AppWorkspace
+        Me.XrTable5.Borders = CType((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTable5.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTable5.Location = New System.Drawing.Point(0, 435)
+        Me.XrTable5.Name = "XrTable5"
+        Me.XrTable5.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow13, Me.XrTableRow14})
+        Me.XrTable5.Size = New System.Drawing.Size(766, 72)
+        Me.XrTable5.StylePriority.UseBorderColor = False
+        Me.XrTable5.StylePriority.UseBorders = False
+        Me.XrTable5.StylePriority.UseFont = False
+        Me.ReportHeader.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.CellAddress2, Me.XrPanel3, Me.XrPanel2, Me.XrTable5, Me.XrTable4, Me.XrTable2, Me.XrTable3, Me.lblCurrentCustDetails2, Me.XrTable1, Me.lblCurrentCustDetails1, Me.CellMode, Me.lblCurrentCustomer, Me.CurrentStoreBrand, Me.CellDate, Me.CellSeries, Me.XrLabel2, Me.CellSR})
+        Me.ReportHeader.Height = 507
+        Me.ReportHeader.Name = "ReportHeader"
+        Me.XrPanel3.BorderColor = System.Drawing.SystemColors.AppWorkspace
+        Me.XrPanel3.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrPanel3.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblCSTNumber, Me.lblTinNumber, Me.lblPhoneNumber, Me.lblCustomerAddress, Me.XrLabel6})
+        Me.XrPanel3.Location = New System.Drawing.Point(0, 113)
+        Me.XrPanel3.Name = "XrPanel3"
+        Me.XrPanel3.Size = New System.Drawing.Size(259, 143)
+        Me.XrPanel3.StylePriority.UseBorderColor = False
+        Me.XrPanel3.StylePriority.UseBorders = False
+        Me.lblCSTNumber.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.lblCSTNumber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCSTNumber.Location = New System.Drawing.Point(25, 121)
+        Me.lblCSTNumber.Name = "lblCSTNumber"
+        Me.lblCSTNumber.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblCSTNumber.Size = New System.Drawing.Size(231, 17)
+        Me.lblCSTNumber.StylePriority.UseBorders = False
+        Me.lblCSTNumber.StylePriority.UseFont = False
+        Me.lblCSTNumber.StylePriority.UseTextAlignment = False
+        Me.lblCSTNumber.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.lblTinNumber.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.lblTinNumber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTinNumber.Location = New System.Drawing.Point(25, 104)
+        Me.lblTinNumber.Name = "lblTinNumber"
+        Me.lblTinNumber.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblTinNumber.Size = New System.Drawing.Size(231, 17)
+        Me.lblTinNumber.StylePriority.UseBorders = False
+        Me.lblTinNumber.StylePriority.UseFont = False
+        Me.lblTinNumber.StylePriority.UseTextAlignment = False
+        Me.lblTinNumber.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.lblPhoneNumber.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.lblPhoneNumber.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPhoneNumber.Location = New System.Drawing.Point(25, 87)
+        Me.lblPhoneNumber.Name = "lblPhoneNumber"
+        Me.lblPhoneNumber.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblPhoneNumber.Size = New System.Drawing.Size(231, 17)
+        Me.lblPhoneNumber.StylePriority.UseBorders = False
+        Me.lblPhoneNumber.StylePriority.UseFont = False
+        Me.lblPhoneNumber.StylePriority.UseTextAlignment = False
+        Me.lblPhoneNumber.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.lblCustomerAddress.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.lblCustomerAddress.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCustomerAddress.Location = New System.Drawing.Point(27, 4)
+        Me.lblCustomerAddress.Multiline = True
+        Me.lblCustomerAddress.Name = "lblCustomerAddress"
+        Me.lblCustomerAddress.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblCustomerAddress.Size = New System.Drawing.Size(231, 83)
+        Me.lblCustomerAddress.StylePriority.UseBorders = False
+        Me.lblCustomerAddress.StylePriority.UseFont = False
+        Me.XrLabel6.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrLabel6.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrLabel6.Location = New System.Drawing.Point(1, 1)
+        Me.XrLabel6.Name = "XrLabel6"
+        Me.XrLabel6.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel6.Size = New System.Drawing.Size(26, 20)
+        Me.XrLabel6.StylePriority.UseBorders = False
+        Me.XrLabel6.StylePriority.UseFont = False
+        Me.XrLabel6.StylePriority.UseTextAlignment = False
+        Me.XrLabel6.Text = "M/s."
+        Me.XrLabel6.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.XrPanel2.BorderColor = System.Drawing.SystemColors.AppWorkspace
+        Me.XrPanel2.Borders = CType((DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Right), DevExpress.XtraPrinting.BorderSide)
+        Me.XrPanel2.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrPictureBox1})
+        Me.XrPanel2.Location = New System.Drawing.Point(150, 0)
+        Me.XrPanel2.Name = "XrPanel2"
+        Me.XrPanel2.Size = New System.Drawing.Size(383, 48)
+        Me.XrPanel2.StylePriority.UseBorderColor = False
+        Me.XrPanel2.StylePriority.UseBorders = False
+        Me.XrPictureBox1.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrPictureBox1.Image = CType(resources.GetObject("XrPictureBox1.Image"), System.Drawing.Image)
+        Me.XrPictureBox1.Location = New System.Drawing.Point(142, 1)
+        Me.XrPictureBox1.Name = "XrPictureBox1"
+        Me.XrPictureBox1.Size = New System.Drawing.Size(58, 42)
+        Me.XrPictureBox1.Sizing = DevExpress.XtraPrinting.ImageSizeMode.StretchImage
+        Me.XrPictureBox1.StylePriority.UseBorders = False
+        Me.ReportFooter.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.lblRemarks, Me.XrLabel9, Me.XrTable8})
+        Me.ReportFooter.Height = 192
+        Me.ReportFooter.Name = "ReportFooter"
+        Me.lblRemarks.BackColor = System.Drawing.Color.Transparent
+        Me.lblRemarks.BorderColor = System.Drawing.SystemColors.AppWorkspace
+        Me.lblRemarks.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Top Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.lblRemarks.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblRemarks.Location = New System.Drawing.Point(100, 0)
+        Me.lblRemarks.Name = "lblRemarks"
+        Me.lblRemarks.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.lblRemarks.Size = New System.Drawing.Size(666, 25)
+        Me.lblRemarks.StylePriority.UseBackColor = False
+        Me.lblRemarks.StylePriority.UseBorderColor = False
+        Me.lblRemarks.StylePriority.UseBorders = False
+        Me.lblRemarks.StylePriority.UseFont = False
+        Me.lblRemarks.StylePriority.UseTextAlignment = False
+        Me.lblRemarks.Text = "Subject to Namakkal Jurisdication Only."
+        Me.lblRemarks.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.XrLabel9.BorderColor = System.Drawing.SystemColors.AppWorkspace
+        Me.XrLabel9.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Top) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel9.Location = New System.Drawing.Point(0, 0)
+        Me.XrLabel9.Name = "XrLabel9"
+        Me.XrLabel9.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrLabel9.Size = New System.Drawing.Size(100, 25)
+        Me.XrLabel9.StylePriority.UseBorderColor = False
+        Me.XrLabel9.StylePriority.UseBorders = False
+        Me.XrLabel9.StylePriority.UseTextAlignment = False
+        Me.XrLabel9.Text = "E. & O.E"
+        Me.XrLabel9.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.XrTable8.Location = New System.Drawing.Point(0, 25)
+        Me.XrTable8.Name = "XrTable8"
+        Me.XrTable8.Rows.AddRange(New DevExpress.XtraReports.UI.XRTableRow() {Me.XrTableRow27})
+        Me.XrTable8.Size = New System.Drawing.Size(766, 167)
+        Me.XrTableRow27.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.XrTableCell30, Me.XrTableCell34})
+        Me.XrTableRow27.Name = "XrTableRow27"
+        Me.XrTableRow27.Size = New System.Drawing.Size(766, 167)
+        Me.XrTableCell30.BorderColor = System.Drawing.SystemColors.AppWorkspace
+        Me.XrTableCell30.Borders = CType(((DevExpress.XtraPrinting.BorderSide.Left Or DevExpress.XtraPrinting.BorderSide.Right) _
+                    Or DevExpress.XtraPrinting.BorderSide.Bottom), DevExpress.XtraPrinting.BorderSide)
+        Me.XrTableCell30.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrLabel12, Me.XrLabel14, Me.XrLabel15, Me.XrLabel13, Me.lblAmtInWords})
+        Me.XrTableCell30.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrTableCell30.Location = New System.Drawing.Point(0, 0)
+        Me.XrTableCell30.Name = "XrTableCell30"
+        Me.XrTableCell30.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.XrTableCell30.Size = New System.Drawing.Size(534, 167)
+        Me.XrTableCell30.StylePriority.UseBorderColor = False
+        Me.XrTableCell30.StylePriority.UseBorders = False
+        Me.XrTableCell30.StylePriority.UseFont = False
+        Me.XrTableCell30.Text = "XrTableCell30"
+        Me.XrLabel12.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.XrLabel12.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.XrLabel12.Location = New System.Drawing.Point(183, 133)
+    End Sub
+
+#End Region
+
+End Class
