@@ -42,7 +42,7 @@ Public Class WelmeRo
         Dim strvalue As String = "1"
         Try
             Dim customerXml As XmlDocument
-            Dim strFormat As String
+            Dim strFormat As String = "0.##"
             Dim XrReortHeader As New RISHeaderPrint4MirevioNew
             Dim strCustomerAddress As New StringBuilder
             Dim strCustomer As New StringBuilder
@@ -69,6 +69,7 @@ Public Class WelmeRo
 
             strvalue = "HeaderTtlStr"
             Dim strtotal As String
+            ParamTable.Clear()
             ParamTable.Add("BillDate", Print_TransactionDate)
             ParamTable.Add("BSeries", Print_TransactionSeries)
             ParamTable.Add("BNumber", Print_TransactionNumber)
