@@ -96,7 +96,7 @@ $$ LANGUAGE sql STABLE;
 -- Mode 'Header': one <Line/> a bill line, in line order. Mode 'HeaderTotal': one
 -- <BillInfo><BillHeaderTotal/></BillInfo> with the bill's totals, laid out as the report adds them:
 -- MRP value, less discount, sub total, add excise duty, sub total, add TNVAT/CST, total.
-CREATE OR REPLACE FUNCTION ssp_GetISPrint4Mirevio(BillDate timestamp, BSeries text, BNumber integer, SCode integer, Mode text)
+CREATE OR REPLACE FUNCTION ssp_GetISPrint4Mirevio("BillDate" timestamp, "BSeries" text, "BNumber" integer, "SCode" integer, "Mode" text)
 RETURNS SETOF text AS $$
     (SELECT xmlelement(name "Line", xmlattributes(
             l.ChapterNumber AS "ChapterNumber",
