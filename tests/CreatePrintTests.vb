@@ -29,6 +29,8 @@ Public Class CreatePrintTests
         Assert.Equal({"1200.00", "60.00", "1140.00", "59.36", "1199.36", "35.20", "1234.56", "1235", "0.44"}, _
                      {report.lblMRP.Text, report.lblDiscountAmt.Text, report.lblSubTotal1.Text, report.lblExcessDuty.Text, report.lblSubTotal2.Text, _
                       report.lblTNCSTAmt.Text, report.lblTotalAmt.Text, report.lblNetAmt.Text, report.lblRoundOffAmt.Text})
+        Assert.Equal("Disc ( 5%)", report.lbllessdiscount.Text)
+        Assert.Equal("TNVAT/CST (4%)", report.lblTNVat.Text)
         Assert.Equal("Rupees One Thousand Two Hundred Thirty Five Only", report.lblAmtInWords.Text)
         Assert.Equal("TOTAL NO.OF PCS = 18", report.CelltotalPcs.Text)
         Assert.Equal("IS/R01/45", report.CellSeries.Text)
