@@ -104,9 +104,8 @@ Public Class WelmeRo
             ' to amount, so with 12 rows the grid shows 10 while the assessable total covers all
             ' 12.
             For i As Integer = 0 To dtset.Tables(0).Rows.Count - 1
-                ' BCest and bCommod live outside the loop and are only overwritten by a non-null
-                ' value. A row with a null ChapterNumber or Commodity therefore prints the
-                ' previous row's text.
+                ' A row with a null ChapterNumber or Commodity prints that cell empty.
+                BCest = "" : bCommod = ""
                 If (dtset.Tables(0).Columns.Contains("ChapterNumber")) Then
                     If Not (dtset.Tables(0).Rows(i)("ChapterNumber") Is DBNull.Value) Then
                         BCest = dtset.Tables(0).Rows(i)("ChapterNumber")

@@ -22,14 +22,14 @@ Public Class CreatePrintRuleTests
     End Sub
 
     <Fact>
-    Public Sub GridShowsTenLinesCarryingTheLineBeforesChapterWhileTheAssessableTotalCoversAll()
+    Public Sub GridShowsTenLinesEachWithItsOwnChapterWhileTheAssessableTotalCoversAll()
         InsertStores(9301, 9302)
         InsertBill(9301, 9302, "IS01", 12)
         Execute("UPDATE ISBillLine SET ChapterNumber = NULL, Commodity = NULL WHERE SCode = @p0 AND LineNumber = 2", 9301)
 
         Dim report As RISHeaderPrint4MirevioNew = PrintBill(9301, BillDate, "IS01", 1, "ORIGINAL")
 
-        Assert.Equal({"611", "Item 1", "2"}, {report.CellCest1.Text, report.CellCommodity1.Text, report.CellQty1.Text})
+        Assert.Equal({"", "", "2"}, {report.CellCest1.Text, report.CellCommodity1.Text, report.CellQty1.Text})
         Assert.Equal("10", report.CellQty9.Text)
         Assert.Equal("4680", report.CellAssessableTtl.Text)
     End Sub
