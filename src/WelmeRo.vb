@@ -84,11 +84,13 @@ Public Class WelmeRo
             ' The rows of that table are the bill lines read below.
             dtset.Tables(0).TableName = "Products"
 
-            ' customerXml is only created when the reply contains a BillInfo element. The node
-            ' lookup below needs it, so the total reply must always have one.
+            ' A total reply without a BillInfo element is treated as an error message and thrown
+            ' with the procedure name appended.
             If strtotal.Contains("<BillInfo>") Then
                 customerXml = New XmlDocument
                 customerXml.LoadXml(strtotal)
+            Else
+                Throw New ApplicationException(strtotal & "-ssp_GetISPrint4Mirevio")
             End If
 
 
