@@ -529,6 +529,8 @@ Public Class WelmeRo
             Return XrReortHeader
         Catch ex As Exception
             Throw ex
+        Finally
+            If Not Con Is Nothing Then Con.Close()
         End Try
     End Function
 #Region "Properties"

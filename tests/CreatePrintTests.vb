@@ -43,4 +43,13 @@ Public Class CreatePrintTests
         Assert.Equal("Phone    : 0452-2345678", report.lblPhoneNumber.Text)
         Assert.Equal("ORIGINAL", report.CellMode.Text)
     End Sub
+
+    <Fact>
+    Public Sub EachPrintGivesItsConnectionBack()
+        InsertInvoice()
+
+        For n As Integer = 1 To 101
+            PrintBill(9101, BillDate, "ISR01", 45, "ORIGINAL")
+        Next
+    End Sub
 End Class
