@@ -1,10 +1,9 @@
 #!/usr/bin/env bash
-# Installs PostgreSQL where it is missing, starts it on this machine, creates the role and the
-# database that the connection strings name ("shopaid"), and loads the schema and any SQL files
-# given as arguments. Run a second time, it still works.
+# Starts PostgreSQL on this machine, creates the role and the database that the connection strings
+# name ("shopaid"), and loads the schema and any SQL files given as arguments. Run a second time, it
+# still works.
 set -euo pipefail
 here=$(cd "$(dirname "$0")" && pwd)
-command -v pg_ctlcluster >/dev/null || { apt-get update && apt-get install -y postgresql; }
 service postgresql start
 until pg_isready -q -h localhost; do sleep 1; done
 as_postgres() { su postgres -c "psql -v ON_ERROR_STOP=1 -q $*"; }

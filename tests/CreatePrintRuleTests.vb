@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 ''' <summary>The rules that CreatePrint rests on, each through IISPrint with its own stores and bill.</summary>
 Public Class CreatePrintRuleTests
     Private Shared ReadOnly BillDate As New Date(2026, 4, 1)

@@ -1,5 +1,3 @@
-Imports DevExpress.XtraReports.UI
-
 Public Class ReportTests
     <Fact>
     Public Sub NewReportLaysOutItsBandsImagesAndDesignedTexts()

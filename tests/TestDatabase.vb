@@ -7,10 +7,7 @@ Module TestDatabase
             Using command As DbCommand = connection.CreateCommand()
                 command.CommandText = sql
                 For i As Integer = 0 To values.Length - 1
-                    Dim parameter As DbParameter = command.CreateParameter()
-                    parameter.ParameterName = "p" & i
-                    parameter.Value = If(values(i), DBNull.Value)
-                    command.Parameters.Add(parameter)
+                    AddParameter(command, "p" & i, If(values(i), DBNull.Value))
                 Next
                 command.ExecuteNonQuery()
             End Using
