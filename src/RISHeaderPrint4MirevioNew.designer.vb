@@ -231,6 +231,7 @@ Partial Class RISHeaderPrint4MirevioNew
     Friend WithEvents XrPictureBox1 As DevExpress.XtraReports.UI.XRPictureBox
     Friend WithEvents XrLabel22 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel24 As DevExpress.XtraReports.UI.XRLabel
+    Private WithEvents XrLabel25 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel26 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents lblExcessDuty As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrPanel3 As DevExpress.XtraReports.UI.XRPanel

@@ -1,4 +1,0 @@
-Partial Class RISHeaderPrint4MirevioNew
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
