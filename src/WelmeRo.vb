@@ -406,19 +406,19 @@ Public Class WelmeRo
 
             Dim StoreXMLNdType As XmlNode
             Dim StoreXml As XmlDocument
-            Dim cino As String
+            Dim strCurrentStoreDetails As String
 
             ' The first lookup is for the issuing store (StoreCode). The second, further down,
             ' passes the bill's CustomerCode to the same procedure. Any reply without a
             ' StoreDetails element is treated as an error message and thrown with the procedure
             ' name appended.
-            cino = GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
+            strCurrentStoreDetails = GetResult4StoredProcedure("ssp_GetStoreDetails4PrintOut", StoreCode)
 
-            If cino.Contains("<StoreDetails>") Then
+            If strCurrentStoreDetails.Contains("<StoreDetails>") Then
                 StoreXml = New XmlDocument
-                StoreXml.LoadXml(cino)
+                StoreXml.LoadXml(strCurrentStoreDetails)
             Else
-                Throw New ApplicationException(cino & "-ssp_GetStoreDetails4PrintOut")
+                Throw New ApplicationException(strCurrentStoreDetails & "-ssp_GetStoreDetails4PrintOut")
             End If
             StoreXMLNdType = StoreXml.SelectSingleNode("//StoreDetails/Store")
 
